@@ -127,6 +127,7 @@ Partial Public Class AdventureWorksDataSet
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
+            MyBase.Tables.Add(New AdventureWorksDataSetTable())
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -147,6 +148,22 @@ Partial Public Class AdventureWorksDataSet
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
         stream.Position = 0
         Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As AdventureWorksDataSet = New AdventureWorksDataSet()
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If (xs.Contains(dsSchema.TargetNamespace) = false) Then
+            xs.Add(dsSchema)
+        End If
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        sequence.Items.Add(any)
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        type.Particle = sequence
+        Return type
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -189,4 +206,94 @@ Partial Public Class AdventureWorksDataSet
     
     Public Delegate Sub AdventureWorksDataSetTableRowChangeEventHandler(ByVal sender As Object, ByVal e As AdventureWorksDataSetTableRowChangeEvent)
     
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class AdventureWorksDataSetTableRowChangeEvent
+        Inherits Global.System.EventArgs
+    End Class
 End Class
+
+'''<summary>
+'''Represents the strongly named DataTable class.
+'''</summary>
+Partial Public Class AdventureWorksDataSetTable
+    Inherits Global.System.Data.DataTable
+    
+    Private columnCategory As Global.System.Data.DataColumn
+    
+    Private columnSubCategory As Global.System.Data.DataColumn
+    
+    Private columnProduct As Global.System.Data.DataColumn
+    
+    Private columnListPrice As Global.System.Data.DataColumn
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.TableName = "AdventureWorksDataSetTable"
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Sub InitVars()
+        Me.columnCategory = MyBase.Columns("Category")
+        Me.columnSubCategory = MyBase.Columns("SubCategory")
+        Me.columnProduct = MyBase.Columns("Product")
+        Me.columnListPrice = MyBase.Columns("ListPrice")
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.columnCategory = New Global.System.Data.DataColumn("Category", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.columnCategory)
+        Me.columnSubCategory = New Global.System.Data.DataColumn("SubCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.columnSubCategory)
+        Me.columnProduct = New Global.System.Data.DataColumn("Product", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.columnProduct)
+        Me.columnListPrice = New Global.System.Data.DataColumn("ListPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.columnListPrice)
+    End Sub
+End Class
+
+Namespace AdventureWorksDataSetTableAdapters
+    
+    '''<summary>
+    '''Fills AdventureWorksDataSetTable from the AdventureWorks database.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class AdventureWorksDataSetTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private Const SelectCommandText As String = "SELECT c.name AS ""Category"", s.name AS ""SubCategory"", p.name AS ""Product"", p.listprice AS ""ListPrice"" " & _
+            "FROM production.product p " & _
+            "JOIN production.productsubcategory s ON s.productsubcategoryid = p.productsubcategoryid " & _
+            "JOIN production.productcategory c ON c.productcategoryid = s.productcategoryid " & _
+            "ORDER BY c.name, s.name, p.name"
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        '''<summary>
+        '''The environment variable ADVENTUREWORKS_CONNECTION, else the local database that db/setup.sh starts.
+        '''</summary>
+        Private Shared ReadOnly Property ConnectionString() As String
+            Get
+                Return If(Global.System.Environment.GetEnvironmentVariable("ADVENTUREWORKS_CONNECTION"), "Host=localhost;Database=AdventureWorks;Username=postgres;Password=postgres")
+            End Get
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As AdventureWorksDataSetTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Using connection As Global.Npgsql.NpgsqlConnection = New Global.Npgsql.NpgsqlConnection(ConnectionString)
+                Using adapter As Global.Npgsql.NpgsqlDataAdapter = New Global.Npgsql.NpgsqlDataAdapter(SelectCommandText, connection)
+                    Return adapter.Fill(dataTable)
+                End Using
+            End Using
+        End Function
+    End Class
+End Namespace
