@@ -5,7 +5,7 @@ cd "$(dirname "$0")/.."
 
 if ! command -v pg_lsclusters > /dev/null; then
     apt-get update
-    apt-get install -y postgresql
+    DEBIAN_FRONTEND=noninteractive apt-get install -y postgresql
 fi
 
 read -r version cluster port status _ < <(pg_lsclusters --no-header | head -n 1)
