@@ -220,14 +220,6 @@ End Class
 Partial Public Class AdventureWorksDataSetTable
     Inherits Global.System.Data.DataTable
     
-    Private columnCategory As Global.System.Data.DataColumn
-    
-    Private columnSubCategory As Global.System.Data.DataColumn
-    
-    Private columnProduct As Global.System.Data.DataColumn
-    
-    Private columnListPrice As Global.System.Data.DataColumn
-    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
@@ -239,22 +231,15 @@ Partial Public Class AdventureWorksDataSetTable
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Friend Sub InitVars()
-        Me.columnCategory = MyBase.Columns("Category")
-        Me.columnSubCategory = MyBase.Columns("SubCategory")
-        Me.columnProduct = MyBase.Columns("Product")
-        Me.columnListPrice = MyBase.Columns("ListPrice")
+        'The table keeps no column fields, so a clone or a read has nothing to re-point.
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitClass()
-        Me.columnCategory = New Global.System.Data.DataColumn("Category", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Me.columnCategory)
-        Me.columnSubCategory = New Global.System.Data.DataColumn("SubCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Me.columnSubCategory)
-        Me.columnProduct = New Global.System.Data.DataColumn("Product", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Me.columnProduct)
-        Me.columnListPrice = New Global.System.Data.DataColumn("ListPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Me.columnListPrice)
+        MyBase.Columns.Add("Category", GetType(String))
+        MyBase.Columns.Add("SubCategory", GetType(String))
+        MyBase.Columns.Add("Product", GetType(String))
+        MyBase.Columns.Add("ListPrice", GetType(Decimal))
     End Sub
 End Class
 
