@@ -10,13 +10,12 @@ Namespace Processing
             Dim table As DataTable = If(TypeOf report.DataSource Is DataSet, CType(report.DataSource, DataSet).Tables(0), CType(report.DataSource, DataTable))
             Dim rows = table.Rows.Cast(Of DataRow)().Where(Function(row) report.Filters.All(Function(filter) Passes(filter, row))).ToList()
             WriteSection(report.Items.OfType(Of ReportHeaderSection)().FirstOrDefault(), Nothing, writer)
-            WriteGroups(report, 0, rows, writer)
+            WriteGroups(report, report.Items.OfType(Of DetailSection)().FirstOrDefault(), 0, rows, writer)
         End Sub
 
         ' Groups nest in order; each instance is tested against the group's filters on its first row.
-        Private Sub WriteGroups(report As Report, level As Integer, rows As List(Of DataRow), writer As TextWriter)
+        Private Sub WriteGroups(report As Report, detail As DetailSection, level As Integer, rows As List(Of DataRow), writer As TextWriter)
             If level = report.Groups.Count Then
-                Dim detail = report.Items.OfType(Of DetailSection)().FirstOrDefault()
                 For Each row In rows
                     WriteSection(detail, row, writer)
                 Next
@@ -27,7 +26,7 @@ Namespace Processing
                 Dim first = instance.First()
                 If group.Filters.All(Function(filter) Passes(filter, first)) Then
                     WriteSection(group.GroupHeader, first, writer)
-                    WriteGroups(report, level + 1, instance.ToList(), writer)
+                    WriteGroups(report, detail, level + 1, instance.ToList(), writer)
                     WriteSection(group.GroupFooter, first, writer)
                 End If
             Next
