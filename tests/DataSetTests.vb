@@ -50,4 +50,17 @@ Public Class DataSetTests
         Assert.Equal({"Bikes", "Cargo Bikes", "Cargo-200 Black", CObj(1899D)}, copy.AdventureWorksDataSetTable.Rows(0).ItemArray)
     End Sub
 
+    <Fact>
+    Public Sub SerializationConstructor_ReadsTheRowsIntoTheTypedTable()
+        Dim dataSet As New AdventureWorksDataSet()
+        dataSet.AdventureWorksDataSetTable.Rows.Add("Bikes", "Cargo Bikes", "Cargo-200 Black", 1899D)
+        Dim info As New System.Runtime.Serialization.SerializationInfo(GetType(AdventureWorksDataSet), New System.Runtime.Serialization.FormatterConverter())
+        dataSet.GetObjectData(info, New System.Runtime.Serialization.StreamingContext())
+
+        Dim copy = CType(Activator.CreateInstance(GetType(AdventureWorksDataSet), System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance, Nothing, {info, New System.Runtime.Serialization.StreamingContext()}, Nothing), AdventureWorksDataSet)
+
+        Assert.IsType(Of AdventureWorksDataSetTable)(copy.AdventureWorksDataSetTable)
+        Assert.Equal({"Bikes", "Cargo Bikes", "Cargo-200 Black", CObj(1899D)}, copy.AdventureWorksDataSetTable.Rows(0).ItemArray)
+    End Sub
+
 End Class
