@@ -10,6 +10,8 @@ fi
 
 read -r version cluster port status _ < <(pg_lsclusters --no-header | head -n 1)
 if [ "$status" != "online" ]; then
+    # A socket lock left by a server that is gone blocks the start once its PID is reused.
+    rm -f "/var/run/postgresql/.s.PGSQL.$port.lock"
     pg_ctlcluster "$version" "$cluster" start
 fi
 for _ in $(seq 30); do
