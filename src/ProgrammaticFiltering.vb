@@ -8,12 +8,12 @@ Partial Public Class ProgrammaticFiltering
         InitializeComponent()
 
         ' Example of programatic filtering
-        Dim expr3 As Filter = New Filter("=Fields.ListPrice", FilterOperator.GreaterThan, "100")
-        Me.Report.Filters.Add(expr3)
+        Dim listPriceFilter As Filter = New Filter("=Fields.ListPrice", FilterOperator.GreaterThan, "100")
+        Me.Report.Filters.Add(listPriceFilter)
 
         ' C% keeps subcategories starting with C; rows must pass both filters.
-        Dim expr1 As Filter = New Filter("=Fields.SubCategory", FilterOperator.Like, "C%")
-        Me.Report.Filters.Add(expr1)
+        Dim subCategoryFilter As Filter = New Filter("=Fields.SubCategory", FilterOperator.Like, "C%")
+        Me.Report.Filters.Add(subCategoryFilter)
 
         Try
             ' A failed fill only reaches debug output, so the report renders from an empty table.
